@@ -902,7 +902,7 @@ Public Class Form1
         ' ListView2 row k is paired with list(k) by position. The rebuild below writes a path at
         ' the same index it read from list1 or list2, but only non-empty entries become rows. The
         ' pairing holds only while the source array has no empty slot before a filled one.
-        Array.Clear(list)
+        Array.Clear(list, 0, list.Length)
         ListView2.Items.Clear()
         Dim i2 As Integer = 0
 
