@@ -215,7 +215,7 @@ Public Class Form1
             Form2.Show()
             ' The full path is rebuilt from the folder last selected in ListBox3 plus the row
             ' text. Image.FromFile keeps the file open while the Image object exists.
-            Form2.PictureBox1.Image = Image.FromFile(directory_lista1 & "\" & ListView1.Items(ListView1.FocusedItem.Index).Text)
+            Form2.PictureBox1.Image = Image.FromFile(directory_lista1 & Path.DirectorySeparatorChar & ListView1.Items(ListView1.FocusedItem.Index).Text)
             Form2.PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
             Form2.Text = ListView1.Items(ListView1.FocusedItem.Index).Text
         End If
@@ -633,15 +633,17 @@ Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Same pattern as memorizza_directory, applied to the codes in ListBox1. Each SetSelected
-    ''' reloads the article list and the note through ListBox1_SelectedIndexChanged.
+    ''' Same pattern as memorizza_directory, applied to the codes in ListBox1, except that the
+    ''' array is resized without Preserve: Form4 can remove codes, and no removed code may stay
+    ''' behind. Each SetSelected reloads the article list and the note through
+    ''' ListBox1_SelectedIndexChanged.
     ''' </summary>
     Public Function memorizza_normative()
 
         Dim i As Integer = 0
 
         If ComboBox1.SelectedIndex = 0 Then
-            ReDim Preserve lista_normative(ListBox1.Items.Count)
+            ReDim lista_normative(ListBox1.Items.Count)
             While (i < ListBox1.Items.Count)
                 ListBox1.SetSelected(i, True)
                 If Not ListBox1.GetItemText(ListBox1.SelectedItem) = "" Then
@@ -650,7 +652,7 @@ Public Class Form1
                 i = i + 1
             End While
         ElseIf ComboBox1.SelectedIndex = 1 Then
-            ReDim Preserve lista_normative1(ListBox1.Items.Count)
+            ReDim lista_normative1(ListBox1.Items.Count)
             While (i < ListBox1.Items.Count)
                 ListBox1.SetSelected(i, True)
                 If Not ListBox1.GetItemText(ListBox1.SelectedItem) = "" Then
