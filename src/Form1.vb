@@ -371,13 +371,20 @@ Public Class Form1
 
     Private Sub RimuoviDallelencoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RimuoviDallelencoToolStripMenuItem.Click
 
-        ' Only the ListView2 row is removed. The paths stored in list, list1 and list2 are not
-        ' changed here.
+        ' The row and its path leave together: the path goes from list and from the case's list1 or
+        ' list2 at the row's index, so the rows after it stay paired with their own paths.
         Dim response As MsgBoxResult = MsgBox("Sei sicuro di voler rimuovere dall'elenco " & ListView2.SelectedItems(0).Text & "?", MsgBoxStyle.YesNo, Title:="Legal Platform")
 
         If response = MsgBoxResult.Yes Then
             If ListView2.SelectedItems.Count > 0 Then
+                Dim indice As Integer = ListView2.SelectedItems(0).Index
                 ListView2.Items.Remove(ListView2.SelectedItems(0))
+                list = list.Where(Function(percorso, k) k <> indice).ToArray()
+                If ComboBox1.SelectedIndex = 0 Then
+                    list1 = list1.Where(Function(percorso, k) k <> indice).ToArray()
+                ElseIf ComboBox1.SelectedIndex = 1 Then
+                    list2 = list2.Where(Function(percorso, k) k <> indice).ToArray()
+                End If
             End If
         End If
     End Sub
@@ -546,11 +553,10 @@ Public Class Form1
         If assistant.Length > 1 Then
             If programma_esterno.Length > 1 Then
                 ' Attached Word files can live in any folder, so the folder comes from the stored
-                ' full path, not from the folder selected in ListBox3. This assigns the shared
-                ' field directory_lista1, so ListView1 builds its paths from this folder until
-                ' ListBox3's selection changes again.
-                directory_lista1 = System.IO.Path.GetDirectoryName(list(ListView2.FocusedItem.Index))
-                Process.Start(programma_esterno & assistant, """" & directory_lista1 & "\" & ListView2.Items(ListView2.FocusedItem.Index).Text & """")
+                ' full path, not from the folder selected in ListBox3. It stays local, so ListView1
+                ' keeps building its paths from the folder chosen in ListBox3.
+                Dim cartella As String = System.IO.Path.GetDirectoryName(list(ListView2.FocusedItem.Index))
+                Process.Start(programma_esterno & assistant, """" & cartella & "\" & ListView2.Items(ListView2.FocusedItem.Index).Text & """")
             Else
                 MsgBox("Errore nell'apertura del File", MsgBoxStyle.Critical, "Legal Platform")
             End If
@@ -666,42 +672,39 @@ Public Class Form1
 
     ''' <summary>
     ''' Stores the articles now in ListBox2 under the code named by normativa, for the current case.
-    ''' With an empty ListBox2 nothing is written and the array keeps its contents. Each SetSelected
-    ''' raises ListBox2_SelectedIndexChanged, which rewrites the note box.
+    ''' With an empty ListBox2 the code is left with no articles. Each SetSelected raises
+    ''' ListBox2_SelectedIndexChanged, which rewrites the note box.
     ''' </summary>
     Public Function ritratta(normativa)
 
         Dim i As Integer
-
-        If ListBox2.Items.Count > 0 Then
 
             ' The case is chosen by the item text here, while the rest of the form uses
             ' SelectedIndex. The two literals must stay identical to the items defined for
             ' ComboBox1 in the designer.
             If ComboBox1.SelectedItem = "1111-78904578A" Then
                 If normativa = "Codice Civile" Then
-                    ' Resizing to the item count gives Count + 1 slots, indices 0 to Count. Slots
-                    ' kept by the resize and not overwritten by the loop retain their earlier
-                    ' values.
-                    ReDim Preserve codice_civile(ListBox2.Items.Count)
+                    ' Resizing to the item count gives Count + 1 empty slots, indices 0 to Count, so
+                    ' the loop leaves exactly the articles in ListBox2 and the last slot empty.
+                    ReDim codice_civile(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
                         codice_civile(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
                     Next
                 ElseIf normativa = "Codice Penale" Then
-                    ReDim Preserve codice_penale(ListBox2.Items.Count)
+                    ReDim codice_penale(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
                         codice_penale(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
                     Next
                 ElseIf normativa = "Codice delle Comunicazioni Elettroniche" Then
-                    ReDim Preserve codice_comunicazioni_elettroniche(ListBox2.Items.Count)
+                    ReDim codice_comunicazioni_elettroniche(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
                         codice_comunicazioni_elettroniche(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
                     Next
                 ElseIf normativa = "Codice dell'amministrazione digitale" Then
-                    ReDim Preserve codice_amministrazione_digitale(ListBox2.Items.Count)
+                    ReDim codice_amministrazione_digitale(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
                         codice_amministrazione_digitale(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
@@ -709,25 +712,25 @@ Public Class Form1
                 End If
             ElseIf ComboBox1.SelectedItem = "333/15978909Bis" Then
                 If normativa = "Codice Civile" Then
-                    ReDim Preserve codice_civile1(ListBox2.Items.Count)
+                    ReDim codice_civile1(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
                         codice_civile1(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
                     Next
                 ElseIf normativa = "Codice Penale" Then
-                    ReDim Preserve codice_penale1(ListBox2.Items.Count)
+                    ReDim codice_penale1(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
                         codice_penale1(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
                     Next
                 ElseIf normativa = "Codice delle Comunicazioni Elettroniche" Then
-                    ReDim Preserve codice_comunicazioni_elettroniche1(ListBox2.Items.Count)
+                    ReDim codice_comunicazioni_elettroniche1(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
                         codice_comunicazioni_elettroniche1(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
                     Next
                 ElseIf normativa = "Codice dell'amministrazione digitale" Then
-                    ReDim Preserve codice_amministrazione_digitale1(ListBox2.Items.Count)
+                    ReDim codice_amministrazione_digitale1(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
                         codice_amministrazione_digitale1(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
@@ -735,7 +738,6 @@ Public Class Form1
                 End If
 
             End If
-        End If
     End Function
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
