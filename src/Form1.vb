@@ -1041,13 +1041,13 @@ Public Class Form1
         RichTextBox1.Clear()
 
         If ComboBox1.SelectedIndex = 0 Then
-            If ListBox1.GetItemText(ListBox1.SelectedItem) = "Codice Civile" Then
+            If ListBox1.GetItemText(If(ListBox1.SelectedItem, "")) = "Codice Civile" Then
                 If ListBox2.GetItemText(ListBox2.SelectedItem) = "Art. 1 - Capacità giuridica" Then
                     RichTextBox1.Text = "Articolo da citare solo per il primo comma"
                 ElseIf ListBox2.GetItemText(ListBox2.SelectedItem) = "Art. 3 - Capacità in materia di lavoro" Then
                     RichTextBox1.Text = "Citato dalla controparte, ma da sottolineare le motivazioni di esclusione"
                 End If
-            ElseIf ListBox1.GetItemText(ListBox1.SelectedItem) = "Codice delle Comunicazioni Elettroniche" Then
+            ElseIf ListBox1.GetItemText(If(ListBox1.SelectedItem, "")) = "Codice delle Comunicazioni Elettroniche" Then
                 If ListBox2.GetItemText(ListBox2.SelectedItem) = "Art. 4 - Obiettivi generali della disciplina di reti e servizi di comunicazione elettronica" Then
                     RichTextBox1.Text = "La controparte contesta reati che vanno interamente contro questo articolo"
                 ElseIf ListBox2.GetItemText(ListBox2.SelectedItem) = "Art. 5 - Regioni ed Enti locali" Then
@@ -1055,13 +1055,13 @@ Public Class Form1
                 End If
             End If
         ElseIf ComboBox1.SelectedIndex = 1 Then
-            If ListBox1.GetItemText(ListBox1.SelectedItem) = "Codice Penale" Then
+            If ListBox1.GetItemText(If(ListBox1.SelectedItem, "")) = "Codice Penale" Then
                 If ListBox2.GetItemText(ListBox2.SelectedItem) = "Art. 2 - Successione di leggi penali" Then
                     RichTextBox1.Text = "Il penale, quindi, decade!"
                 ElseIf ListBox2.GetItemText(ListBox2.SelectedItem) = "Art. 5 - Ignoranza della legge penale" Then
                     RichTextBox1.Text = "Come fa la controparte ad opporre l'ignoranza con questo articolo?"
                 End If
-            ElseIf ListBox1.GetItemText(ListBox1.SelectedItem) = "Codice dell'amministrazione digitale" Then
+            ElseIf ListBox1.GetItemText(If(ListBox1.SelectedItem, "")) = "Codice dell'amministrazione digitale" Then
                 If ListBox2.GetItemText(ListBox2.SelectedItem) = "Art. 1 - Definizioni" Then
                     RichTextBox1.Text = "Ma le conoscono le definizioni?"
                 ElseIf ListBox2.GetItemText(ListBox2.SelectedItem) = "Art. 5bis - Comunicazioni tra imprese e amministrazioni pubbliche (1)" Then

@@ -30,7 +30,7 @@ Public Class Form5
         ' Button1 passes it to Form1.ritratta. When none of the four names match, the window
         ' closes and shows an error box. Label1 then keeps the text given in InitializeComponent,
         ' and the checklist stays empty.
-        If Form1.ListBox1.GetItemText(Form1.ListBox1.SelectedItem) = "Codice Civile" Then
+        If Form1.ListBox1.GetItemText(If(Form1.ListBox1.SelectedItem, "")) = "Codice Civile" Then
             ' Must equal the name tested by the first branch of
             ' CheckedListBox1_SelectedIndexChanged. If only this copy changes, no article of this
             ' code shows any text.
@@ -44,7 +44,7 @@ Public Class Form5
             CheckedListBox1.Items.Add("Art. 3 - Capacità in materia di lavoro")
             CheckedListBox1.Items.Add("Art. 4 - Commorienza")
             CheckedListBox1.Items.Add("Art. 5 - Atti di disposizione del proprio corpo")
-        ElseIf Form1.ListBox1.GetItemText(Form1.ListBox1.SelectedItem) = "Codice Penale" Then
+        ElseIf Form1.ListBox1.GetItemText(If(Form1.ListBox1.SelectedItem, "")) = "Codice Penale" Then
             ' Must equal the name tested by the Codice Penale branch of the selection handler.
             Label1.Text = "Codice Penale"
             ' These titles also run from "Art. 1" to "Art. 5", like those of the other codes.
@@ -55,7 +55,7 @@ Public Class Form5
             CheckedListBox1.Items.Add("Art. 3 - Obbligatorietà della legge penale")
             CheckedListBox1.Items.Add("Art. 4 - Cittadino italiano. Territorio dello Stato")
             CheckedListBox1.Items.Add("Art. 5 - Ignoranza della legge penale")
-        ElseIf Form1.ListBox1.GetItemText(Form1.ListBox1.SelectedItem) = "Codice delle Comunicazioni Elettroniche" Then
+        ElseIf Form1.ListBox1.GetItemText(If(Form1.ListBox1.SelectedItem, "")) = "Codice delle Comunicazioni Elettroniche" Then
             ' Must equal the name tested by the Codice delle Comunicazioni Elettroniche branch of
             ' the selection handler.
             Label1.Text = "Codice delle Comunicazioni Elettroniche"
@@ -71,7 +71,7 @@ Public Class Form5
             ' article number.
             CheckedListBox1.Items.Add("Art. 4 - Obiettivi generali della disciplina di reti e servizi di comunicazione elettronica")
             CheckedListBox1.Items.Add("Art. 5 - Regioni ed Enti locali")
-        ElseIf Form1.ListBox1.GetItemText(Form1.ListBox1.SelectedItem) = "Codice dell'amministrazione digitale" Then
+        ElseIf Form1.ListBox1.GetItemText(If(Form1.ListBox1.SelectedItem, "")) = "Codice dell'amministrazione digitale" Then
             ' The apostrophe sits inside a string literal, so VB treats it as text and not as the
             ' start of a comment. Must equal the name tested by the last branch of the selection
             ' handler and the text of the item in Form1.ListBox1.
