@@ -1,0 +1,36 @@
+Imports System.IO
+
+''' <summary>Folders of the case and their files (JOBS.md 4).</summary>
+Public Class CartelleTests
+
+    <Fact>
+    Public Sub UnaCartellaAggiuntaElencaISuoiFileERestaAllaPratica()
+        Avvia(Sub(f)
+                  Dim cartella = CartellaDiProva()
+                  AggiungiCartella(f, cartella)
+                  Assert.Equal({cartella}, Voci(f.ListBox3.Items))
+                  Assert.Equal({"atto.pdf", "bozza.docm", "foto.png", "memoria.docx", "replica.docx"}, Voci(f.ListView1.Items).OrderBy(Function(n) n))
+                  Assert.Equal(5, f.ListView1.SmallImageList.Images.Count)
+                  f.ComboBox1.SelectedIndex = 1
+                  Assert.Empty(f.ListBox3.Items)
+                  f.ComboBox1.SelectedIndex = 0
+                  Assert.Equal({cartella}, Voci(f.ListBox3.Items))
+                  Assert.Contains("memoria.docx", Voci(f.ListView1.Items))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SceglierUnaCartellaNellElencoNeElencaIFile()
+        Avvia(Sub(f)
+                  Dim prima = CartellaDiProva()
+                  Dim seconda = Path.Combine(Path.GetTempPath(), "legalplatform-" & Guid.NewGuid().ToString("N"))
+                  Directory.CreateDirectory(seconda)
+                  File.WriteAllText(Path.Combine(seconda, "ricorso.pdf"), "")
+                  AggiungiCartella(f, prima)
+                  AggiungiCartella(f, seconda)
+                  Assert.Equal({"ricorso.pdf"}, Voci(f.ListView1.Items))
+                  f.ListBox3.SelectedIndex = 0
+                  Assert.Contains("foto.png", Voci(f.ListView1.Items))
+              End Sub)
+    End Sub
+End Class
