@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>Folders of the case and their files (JOBS.md 4).</summary>
 Public Class CartelleTests
 

@@ -1,6 +1,3 @@
-Imports System.ComponentModel
-Imports System.IO
-
 ''' <summary>Attached Word files and their context menu (JOBS.md 6 and 7).</summary>
 Public Class FilesDiScritturaTests
 

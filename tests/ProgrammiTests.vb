@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>Files handed to Word, Acrobat and Explorer, and the messages when that fails (JOBS.md 5 to 7).</summary>
 Public Class ProgrammiTests
 
