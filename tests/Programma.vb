@@ -30,6 +30,10 @@ Module Programma
 
     Private Sub SulThreadUI(azione As Action)
         If ponte Is Nothing Then
+            ' The program looks for Word under the Programs folder and for Explorer on PATH: both
+            ' point at the tests' own folders, whatever order the tests run in.
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Path.GetTempPath(), "legalplatform-programmi"))
+            Environment.SetEnvironmentVariable("PATH", Path.GetDirectoryName(Explorer) & ":" & Environment.GetEnvironmentVariable("PATH"))
             Dim pronto As New ManualResetEventSlim()
             Dim ui As New Thread(Sub()
                                      ponte = New Control()
@@ -118,11 +122,6 @@ Module Programma
     ''' that folder before is put back after. Returns what the stand-in printed.
     ''' </summary>
     Function ConIlProgramma(programma As String, corpo As Action) As String
-        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Path.GetTempPath(), "legalplatform-programmi"))
-        Dim cartellaBin = Path.GetDirectoryName(Explorer)
-        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(cartellaBin) Then
-            Environment.SetEnvironmentVariable("PATH", cartellaBin & ":" & Environment.GetEnvironmentVariable("PATH"))
-        End If
         Dim stub = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", Path.GetFileName(programma)))
         Dim uscita = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Accantona(Path.GetDirectoryName(programma),
