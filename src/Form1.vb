@@ -72,6 +72,9 @@ Public Class Form1
         Dim apertura As Boolean = False
         Dim apertura1 As Boolean = False
 
+        ' The event is raised for a deselection too: only a chosen file is opened.
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
+
         ' The extension is the text after the last dot. A name without a dot yields the whole
         ' name. The comparisons below are case-sensitive, so "DOCX" is not recognised.
         estensione = Split(ListView1.Items(ListView1.FocusedItem.Index).Text, ".")
@@ -266,6 +269,9 @@ Public Class Form1
 
         ListView1.Items.Clear()
         ListView1.View = View.SmallIcon
+
+        ' Clearing the list, as a change of case number does, leaves no folder selected.
+        If ListBox3.SelectedItem Is Nothing Then Exit Sub
 
         ' Stored so the ListView1 handlers can rebuild full paths from the bare file names shown
         ' in the list.

@@ -29,6 +29,8 @@ Public Class CartelleTests
                   Assert.Equal({"ricorso.pdf"}, Voci(f.ListView1.Items))
                   f.ListBox3.SelectedIndex = 0
                   Assert.Contains("foto.png", Voci(f.ListView1.Items))
+                  f.ListBox3.ClearSelected()
+                  Assert.Empty(f.ListView1.Items)
               End Sub)
     End Sub
 End Class

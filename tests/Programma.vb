@@ -104,6 +104,7 @@ Module Programma
     Sub Scegli(lista As ListView, nome As String)
         Dim riga = lista.Items.Cast(Of ListViewItem)().First(Function(r) r.Text = nome)
         riga.Focused = True
+        lista.SelectedItems.Clear()
         riga.Selected = True
     End Sub
 
