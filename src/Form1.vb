@@ -76,8 +76,8 @@ Public Class Form1
         If ListView1.SelectedItems.Count = 0 Then Exit Sub
 
         ' The extension is the text after the last dot. A name without a dot yields the whole
-        ' name. The comparisons below are case-sensitive, so "DOCX" is not recognised.
-        estensione = Split(ListView1.Items(ListView1.FocusedItem.Index).Text, ".")
+        ' name. The name is read in lower case, so "DOCX" is recognised too.
+        estensione = Split(ListView1.Items(ListView1.FocusedItem.Index).Text.ToLower(), ".")
         If estensione(estensione.Count - 1) = "doc" Or estensione(estensione.Count - 1) = "docx" Then
             assistant = "\winword.exe"
             apertura = True
@@ -282,27 +282,28 @@ Public Class Form1
         ' Dim l -ListViewItem- da caricare con gli elementi testuali
         Dim l As New List(Of ListViewItem)()
         ' A fresh ImageList is built on every folder change, and each row's ImageIndex is the icon
-        ' added just before it. Files are matched by substring on the full path, not by extension.
+        ' added just before it. Files are matched on their extension, read in lower case.
         ' The tests run in order: images first, then pdf, then Word. Files that match none of
         ' them, including bmp, Excel and PowerPoint files, are not listed.
         il.ImageSize = New Point(30, 30)
         ' Carico il Ciclo di seguito con leggendo tutti i file nella directory corrente
         For Each file As String In Directory.GetFiles(ListBox3.SelectedItem.ToString)
+            Dim estensione As String = Path.GetExtension(file).ToLower()
             ' Per le immagini carico SmallImageList con le immagini del contenuto
-            If file.Contains(".png") Or file.Contains(".jpeg") Or file.Contains(".ico") Or file.Contains(".jpg") Or file.Contains(".gif") Then
+            If estensione.Contains(".png") Or estensione.Contains(".jpeg") Or estensione.Contains(".ico") Or estensione.Contains(".jpg") Or estensione.Contains(".gif") Then
                 il.Images.Add(Image.FromFile(file))
                 l.Add(New ListViewItem(Path.GetFileName(file)) With {
                     .ImageIndex = il.Images.Count - 1
                 })
 
-            ElseIf file.Contains(".pdf") Then
+            ElseIf estensione.Contains(".pdf") Then
                 ' In ImageList1, index 0 holds the pdf icon and index 1 the Word icon, as set in
                 ' the designer.
                 il.Images.Add(ImageList1.Images(0))
                 l.Add(New ListViewItem(Path.GetFileName(file)) With {
                     .ImageIndex = il.Images.Count - 1
                 })
-            ElseIf file.Contains(".doc") Or file.Contains(".docx") Then
+            ElseIf estensione.Contains(".doc") Or estensione.Contains(".docx") Then
                 il.Images.Add(ImageList1.Images(1))
 
                 l.Add(New ListViewItem(Path.GetFileName(file)) With {
@@ -325,9 +326,9 @@ Public Class Form1
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
 
-            ' The dialog filter already limits the choice to Word files. A ".docx" name also
-            ' contains ".doc".
-            If OpenFileDialog1.FileName.Contains(".doc") Or OpenFileDialog1.FileName.Contains(".docx") Then
+            ' The dialog filter already limits the choice to Word files, whatever the case of the
+            ' extension, so the name is read in lower case. A ".docx" name also contains ".doc".
+            If OpenFileDialog1.FileName.ToLower().Contains(".doc") Or OpenFileDialog1.FileName.ToLower().Contains(".docx") Then
                 Dim il As New ImageList()
                 Dim l As New List(Of ListViewItem)
                 ' A new single-icon ImageList replaces the previous one on each add. Every row in
@@ -419,7 +420,7 @@ Public Class Form1
         Dim apertura As Boolean = False
         Dim apertura1 As Boolean = False
 
-        estensione = Split(ListView2.Items(ListView2.FocusedItem.Index).Text, ".")
+        estensione = Split(ListView2.Items(ListView2.FocusedItem.Index).Text.ToLower(), ".")
         If estensione(estensione.Count - 1) = "doc" Or estensione(estensione.Count - 1) = "docx" Then
             assistant = "\winword.exe"
             apertura = True

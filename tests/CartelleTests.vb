@@ -33,4 +33,22 @@ Public Class CartelleTests
                   Assert.Empty(f.ListView1.Items)
               End Sub)
     End Sub
+
+    <Fact>
+    Public Sub IFileSonoElencatiEApertiPerLaLoroEstensioneAncheInMaiuscolo()
+        Avvia(Sub(f)
+                  Dim cartella = Path.Combine(Path.GetTempPath(), "legalplatform-" & Guid.NewGuid().ToString("N") & ".png")
+                  Directory.CreateDirectory(cartella)
+                  Using immagine As New Bitmap(8, 8)
+                      immagine.Save(Path.Combine(cartella, "FOTO.JPG"), Imaging.ImageFormat.Jpeg)
+                  End Using
+                  File.WriteAllText(Path.Combine(cartella, "atto.pdf"), "atto.pdf")
+                  AggiungiCartella(f, cartella)
+                  Assert.Equal({"atto.pdf", "FOTO.JPG"}, Voci(f.ListView1.Items).OrderBy(Function(n) n))
+                  Using New Dialoghi()
+                      Scegli(f.ListView1, "FOTO.JPG")
+                  End Using
+                  Assert.Equal("FOTO.JPG", legalplatform.My.MyProject.Forms.Form2.Text)
+              End Sub)
+    End Sub
 End Class

@@ -39,6 +39,19 @@ Public Class FilesDiScritturaTests
     End Sub
 
     <Fact>
+    Public Sub UnFileWordConLEstensioneInMaiuscoloSiAllegaESiApre()
+        Avvia(Sub(f)
+                  Dim percorso = Path.Combine(CartellaDiProva(), "RICORSO.DOCX")
+                  File.WriteAllText(percorso, "")
+                  AllegaFile(f, percorso)
+                  Assert.Equal({"RICORSO.DOCX"}, Voci(f.ListView2.Items))
+                  Scegli(f.ListView2, "RICORSO.DOCX")
+                  Assert.Equal("winword.exe: " & percorso & " (exists)" & vbLf,
+                               ConIlProgramma(Word, Sub() Gestore(f, "ListView2_MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))))
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub IlMenuNascondeLeVociSenzaUnFileScelto()
         Avvia(Sub(f)
                   Dim voci = {f.InfoPercorsoFileToolStripMenuItem, f.ApriPercorsoFileToolStripMenuItem, f.RimuoviDallelencoToolStripMenuItem}
