@@ -217,7 +217,9 @@ Public Class Form1
             ' window and replaces the picture.
             Form2.Show()
             ' The full path is rebuilt from the folder last selected in ListBox3 plus the row
-            ' text. Image.FromFile keeps the file open while the Image object exists.
+            ' text. Image.FromFile keeps the file open while the Image object exists, so the
+            ' picture it replaces is disposed first.
+            If Form2.PictureBox1.Image IsNot Nothing Then Form2.PictureBox1.Image.Dispose()
             Form2.PictureBox1.Image = Image.FromFile(directory_lista1 & Path.DirectorySeparatorChar & ListView1.Items(ListView1.FocusedItem.Index).Text)
             Form2.PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
             Form2.Text = ListView1.Items(ListView1.FocusedItem.Index).Text
@@ -291,7 +293,10 @@ Public Class Form1
             Dim estensione As String = Path.GetExtension(file).ToLower()
             ' Per le immagini carico SmallImageList con le immagini del contenuto
             If estensione.Contains(".png") Or estensione.Contains(".jpeg") Or estensione.Contains(".ico") Or estensione.Contains(".jpg") Or estensione.Contains(".gif") Then
-                il.Images.Add(Image.FromFile(file))
+                ' The thumbnail is a copy, so the file is released as soon as it is read.
+                Using immagine As Image = Image.FromFile(file)
+                    il.Images.Add(New Bitmap(immagine))
+                End Using
                 l.Add(New ListViewItem(Path.GetFileName(file)) With {
                     .ImageIndex = il.Images.Count - 1
                 })
@@ -579,8 +584,12 @@ Public Class Form1
         Dim i As Integer
 
         ' Form4 is shown without waiting for it, and the boxes are then checked for each code
-        ' listed for the current case.
+        ' listed for the current case. A window still open from another case is reused, so its
+        ' boxes are cleared first.
         Form4.Show()
+        For Each box As CheckBox In {Form4.CheckBox1, Form4.CheckBox2, Form4.CheckBox3, Form4.CheckBox4}
+            box.Checked = False
+        Next
 
         If ListBox1.Items.Count > 0 Then
             For i = 0 To ListBox1.Items.Count - 1
@@ -590,8 +599,7 @@ Public Class Form1
                 ListBox1.SetSelected(i, True)
                 If ListBox1.GetItemText(ListBox1.SelectedItem) = "Codice Civile" Then
                     ' The code names must match, character for character, the strings stored in
-                    ' lista_normative and lista_normative1. Boxes are only ever set to checked
-                    ' here, never cleared.
+                    ' lista_normative and lista_normative1.
                     Form4.CheckBox1.Checked = True
                 ElseIf ListBox1.GetItemText(ListBox1.SelectedItem) = "Codice Penale" Then
                     Form4.CheckBox2.Checked = True
