@@ -1,4 +1,4 @@
-''' <summary>The articles of a code in Form5 (JOBS.md 9).</summary>
+''' <summary>The articles of a code in Form5.</summary>
 Public Class ArticoliTests
 
     Private Shared Function ApriArticoli(f As Form1) As Form5

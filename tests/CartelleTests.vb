@@ -1,4 +1,4 @@
-''' <summary>Folders of the case and their files (JOBS.md 4).</summary>
+''' <summary>Folders of the case and their files.</summary>
 Public Class CartelleTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Attached Word files and their context menu (JOBS.md 6 and 7).</summary>
+''' <summary>Attached Word files and their context menu.</summary>
 Public Class FilesDiScritturaTests
 
     <Fact>

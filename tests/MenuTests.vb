@@ -1,4 +1,4 @@
-''' <summary>The menus and the Salva button (JOBS.md 10).</summary>
+''' <summary>The menus and the Salva button.</summary>
 Public Class MenuTests
 
     <Fact>

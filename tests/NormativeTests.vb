@@ -1,4 +1,4 @@
-''' <summary>The codes of the case in Form4 (JOBS.md 8).</summary>
+''' <summary>The codes of the case in Form4.</summary>
 Public Class NormativeTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>The start, the case number and the codes with their articles and notes (JOBS.md 1 to 3).</summary>
+''' <summary>The start, the case number and the codes with their articles and notes.</summary>
 Public Class PraticaTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Files handed to Word, Acrobat and Explorer, and the messages when that fails (JOBS.md 5 to 7).</summary>
+''' <summary>Files handed to Word, Acrobat and Explorer, and the messages when that fails.</summary>
 Public Class ProgrammiTests
 
     <Fact>
