@@ -59,7 +59,7 @@ Public Class Form1
         ' After a folder is added, the whole ListBox3 content is copied into the current case's
         ' directory array.
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
-            ListBox3.Items.Add(FolderBrowserDialog1.SelectedPath.ToString())
+            ListBox3.Items.Add(FolderBrowserDialog1.SelectedPath)
             memorizza_directory()
         End If
     End Sub
@@ -704,25 +704,25 @@ Public Class Form1
                     ReDim codice_civile(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
-                        codice_civile(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
+                        codice_civile(i) = ListBox2.GetItemText(ListBox2.SelectedItem)
                     Next
                 ElseIf normativa = "Codice Penale" Then
                     ReDim codice_penale(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
-                        codice_penale(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
+                        codice_penale(i) = ListBox2.GetItemText(ListBox2.SelectedItem)
                     Next
                 ElseIf normativa = "Codice delle Comunicazioni Elettroniche" Then
                     ReDim codice_comunicazioni_elettroniche(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
-                        codice_comunicazioni_elettroniche(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
+                        codice_comunicazioni_elettroniche(i) = ListBox2.GetItemText(ListBox2.SelectedItem)
                     Next
                 ElseIf normativa = "Codice dell'amministrazione digitale" Then
                     ReDim codice_amministrazione_digitale(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
-                        codice_amministrazione_digitale(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
+                        codice_amministrazione_digitale(i) = ListBox2.GetItemText(ListBox2.SelectedItem)
                     Next
                 End If
             ElseIf ComboBox1.SelectedItem = "333/15978909Bis" Then
@@ -730,25 +730,25 @@ Public Class Form1
                     ReDim codice_civile1(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
-                        codice_civile1(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
+                        codice_civile1(i) = ListBox2.GetItemText(ListBox2.SelectedItem)
                     Next
                 ElseIf normativa = "Codice Penale" Then
                     ReDim codice_penale1(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
-                        codice_penale1(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
+                        codice_penale1(i) = ListBox2.GetItemText(ListBox2.SelectedItem)
                     Next
                 ElseIf normativa = "Codice delle Comunicazioni Elettroniche" Then
                     ReDim codice_comunicazioni_elettroniche1(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
-                        codice_comunicazioni_elettroniche1(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
+                        codice_comunicazioni_elettroniche1(i) = ListBox2.GetItemText(ListBox2.SelectedItem)
                     Next
                 ElseIf normativa = "Codice dell'amministrazione digitale" Then
                     ReDim codice_amministrazione_digitale1(ListBox2.Items.Count)
                     For i = 0 To ListBox2.Items.Count - 1
                         ListBox2.SetSelected(i, True)
-                        codice_amministrazione_digitale1(i) = ListBox2.GetItemText(ListBox2.SelectedItem).ToString
+                        codice_amministrazione_digitale1(i) = ListBox2.GetItemText(ListBox2.SelectedItem)
                     Next
                 End If
 

@@ -21,9 +21,7 @@ Public Class Form5
         ' handler is what makes it visible. With an empty Form1.ListBox2 and no click by the user
         ' it never appears.
         RichTextBox1.Clear() : RichTextBox1.Visible = False
-        ' The For statements below assign both counters before use, so these starting values are
-        ' never read.
-        Dim i As Integer = 0 : Dim b As Integer = 0
+        Dim i As Integer : Dim b As Integer
 
         ' Only the matching branch sets Label1.Text. That value then serves as the key for the
         ' rest of the window: the selection handler compares it against the same four names, and
@@ -99,27 +97,25 @@ Public Class Form5
         ' 3 saved titles against the 7 articles of the digital administration code make 21
         ' comparisons, each preceded by a selection.
         If Label1.Text <> "" Then
-            i = 0
             ' With an empty Form1.ListBox2 the range is 0 To -1, so neither loop runs: nothing is
             ' checked, nothing is selected, and the text pane stays hidden.
-            For i = 0 To Form1.ListBox2.Items.Count - 1 Step +1
+            For i = 0 To Form1.ListBox2.Items.Count - 1
                 ' The comparison below reads ListBox2.SelectedItem, so this call must make item i
                 ' the one SelectedItem returns. As a side effect the selection in the main
                 ' window's list is changed and stays changed after this window loads.
                 Form1.ListBox2.SetSelected(i, True)
-                b = 0
                 ' Each SetSelected below raises SelectedIndexChanged, so
                 ' CheckedListBox1_SelectedIndexChanged runs once per comparison. Each run makes
                 ' the pane visible and loads that article's text. When the loops finish, the last
                 ' checklist item is selected and its text is on screen.
-                For b = 0 To CheckedListBox1.Items.Count - 1 Step +1
+                For b = 0 To CheckedListBox1.Items.Count - 1
                     ' The comparison reads Items(b) directly and does not use this selection; the
                     ' visible effect of the call is the handler run described above.
                     CheckedListBox1.SetSelected(b, True)
                     ' Exact, case-sensitive equality on full titles. A saved title that differs by
                     ' one space or one footnote marker stays unchecked. A title saved twice just
                     ' checks the same item again.
-                    If Form1.ListBox2.GetItemText(Form1.ListBox2.SelectedItem).ToString() = CheckedListBox1.Items(b).ToString() Then
+                    If Form1.ListBox2.GetItemText(Form1.ListBox2.SelectedItem) = CheckedListBox1.Items(b).ToString() Then
                         ' Only ever sets Checked and never clears it. Unmatched items stay
                         ' unchecked because the list was rebuilt empty at the start of Load.
                         CheckedListBox1.SetItemCheckState(b, CheckState.Checked)
@@ -531,7 +527,7 @@ Public Class Form5
         Form1.ListBox2.Items.Clear()
         ' With an empty checklist the range is 0 To -1, so the loop does not run and
         ' Form1.ListBox2 stays empty.
-        For i = 0 To CheckedListBox1.Items.Count - 1 Step +1
+        For i = 0 To CheckedListBox1.Items.Count - 1
             ' The Add below reads SelectedItem, so item i must be selected first. This also raises
             ' SelectedIndexChanged, which loads each article's text in turn before the window
             ' closes.
