@@ -34,7 +34,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Article texts per code, one array set per case. Each starts with six slots, of which only
-    ''' the first two are seeded, and ritratta resizes it to the current article count.
+    ''' the first two are seeded, and memorizza_articoli resizes it to the current article count.
     ''' </summary>
     Dim codice_civile(5) As String
     Dim codice_penale(5) As String
@@ -690,7 +690,7 @@ Public Class Form1
     ''' With an empty ListBox2 the code is left with no articles. Each SetSelected raises
     ''' ListBox2_SelectedIndexChanged, which rewrites the note box.
     ''' </summary>
-    Public Function ritratta(normativa)
+    Public Function memorizza_articoli(normativa)
 
         Dim i As Integer
 

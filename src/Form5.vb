@@ -25,9 +25,9 @@ Public Class Form5
 
         ' Only the matching branch sets Label1.Text. That value then serves as the key for the
         ' rest of the window: the selection handler compares it against the same four names, and
-        ' Button1 passes it to Form1.ritratta. When none of the four names match, the window
-        ' closes and shows an error box. Label1 then keeps the text given in InitializeComponent,
-        ' and the checklist stays empty.
+        ' Button1 passes it to Form1.memorizza_articoli. When none of the four names match, the
+        ' window closes and shows an error box. Label1 then keeps the text given in
+        ' InitializeComponent, and the checklist stays empty.
         If Form1.ListBox1.GetItemText(If(Form1.ListBox1.SelectedItem, "")) = "Codice Civile" Then
             ' Must equal the name tested by the first branch of
             ' CheckedListBox1_SelectedIndexChanged. If only this copy changes, no article of this
@@ -61,7 +61,7 @@ Public Class Form5
             ' "Art. 1 - Definizioni" is also the first title of the Codice dell'amministrazione
             ' digitale. Form1.ListBox2 holds titles only, so a title saved while one code was open
             ' pre-checks the same-named article when the other code is opened. The code name
-            ' reaches Form1 only as the argument of ritratta.
+            ' reaches Form1 only as the argument of memorizza_articoli.
             CheckedListBox1.Items.Add("Art. 1 - Definizioni")
             CheckedListBox1.Items.Add("Art. 2 - Campo di applicazione")
             CheckedListBox1.Items.Add("Art. 3 - Principi generali")
@@ -518,7 +518,8 @@ Public Class Form5
     ''' <summary>
     ''' Writes the checked articles back to the main window. Form1.ListBox2 is cleared first, so
     ''' afterwards it holds exactly the checked titles in checklist order, and with nothing checked
-    ''' it ends up empty. Only titles are written; the code name goes separately to Form1.ritratta.
+    ''' it ends up empty. Only titles are written; the code name goes separately to
+    ''' Form1.memorizza_articoli.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim i As Integer = 0
@@ -541,7 +542,7 @@ Public Class Form5
         Next
         ' Runs only after Form1.ListBox2 has been refilled, and passes the code name that
         ' Form5_Load put in Label1.
-        Form1.ritratta(Label1.Text)
+        Form1.memorizza_articoli(Label1.Text)
         ' Closing comes last, so every step above still runs against this window's controls.
         Me.Close()
     End Sub
