@@ -48,9 +48,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Form-level flag. The first call to ComboBox1_SelectedIndexChanged seeds the data for the
-    ''' first case number and then sets it to False, so the seeding runs once. The handlers for
-    ''' ListView1 and ListView2 each declare a local apertura that hides this field, so their
-    ''' assignments never touch this flag.
+    ''' first case number and then sets it to False, so the seeding runs once.
     ''' </summary>
     Dim apertura As Boolean = True
 
@@ -69,8 +67,8 @@ Public Class Form1
         Dim programma_esterno As String = ""
         Dim assistant As String = ""
         Dim estensione() As String
-        Dim apertura As Boolean = False
-        Dim apertura1 As Boolean = False
+        Dim apertura_office As Boolean = False
+        Dim apertura_immagine As Boolean = False
 
         ' The event is raised for a deselection too: only a chosen file is opened.
         If ListView1.SelectedItems.Count = 0 Then Exit Sub
@@ -80,18 +78,18 @@ Public Class Form1
         estensione = Split(ListView1.Items(ListView1.FocusedItem.Index).Text.ToLower(), ".")
         If estensione(estensione.Count - 1) = "doc" Or estensione(estensione.Count - 1) = "docx" Then
             assistant = "\winword.exe"
-            apertura = True
+            apertura_office = True
         ElseIf estensione(estensione.Count - 1) = "xls" Or estensione(estensione.Count - 1) = "xlsx" Then
             assistant = "\excel.exe"
-            apertura = True
+            apertura_office = True
         ElseIf estensione(estensione.Count - 1) = "pps" Or estensione(estensione.Count - 1) = "ppsx" Or estensione(estensione.Count - 1) = "ppt" Or estensione(estensione.Count - 1) = "pptx" Then
             assistant = "\powerpnt.exe"
-            apertura = True
+            apertura_office = True
         Else
-            apertura = False
+            apertura_office = False
         End If
 
-        If apertura = True Then
+        If apertura_office = True Then
             ' Office folders are probed from the newest version number to the oldest, and the
             ' first folder that exists wins. Within a version the root and non-root layouts are
             ' tried under both base folders, with " (x86)" appended to the base path. If none
@@ -210,9 +208,9 @@ Public Class Form1
                 programma_esterno = My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\Adobe\Acrobat DC\Acrobat"
             End If
         ElseIf estensione(estensione.Count - 1) = "png" Or estensione(estensione.Count - 1) = "jpg" Or estensione(estensione.Count - 1) = "jpeg" Or estensione(estensione.Count - 1) = "bmp" Or estensione(estensione.Count - 1) = "gif" Or estensione(estensione.Count - 1) = "ico" Then
-            ' Images open in the viewer form, not an external program. apertura1 suppresses the
-            ' unknown-extension message, because assistant stays empty for this branch.
-            apertura1 = True
+            ' Images open in the viewer form, not an external program. apertura_immagine suppresses
+            ' the unknown-extension message, because assistant stays empty for this branch.
+            apertura_immagine = True
             ' Show is called before the image is assigned. A second image reuses the same viewer
             ' window and replaces the picture.
             Form2.Show()
@@ -236,7 +234,7 @@ Public Class Form1
                 MsgBox("Errore nell'apertura del File", MsgBoxStyle.Critical, "Legal Platform")
             End If
         Else
-            If apertura1 = False Then
+            If apertura_immagine = False Then
                 MsgBox("Estensione del file non riconosciuto", MsgBoxStyle.Critical, "Legal Platform")
             End If
         End If
@@ -422,24 +420,24 @@ Public Class Form1
         Dim programma_esterno As String = ""
         Dim assistant As String = ""
         Dim estensione() As String
-        Dim apertura As Boolean = False
-        Dim apertura1 As Boolean = False
+        Dim apertura_office As Boolean = False
+        Dim apertura_immagine As Boolean = False
 
         estensione = Split(ListView2.Items(ListView2.FocusedItem.Index).Text.ToLower(), ".")
         If estensione(estensione.Count - 1) = "doc" Or estensione(estensione.Count - 1) = "docx" Then
             assistant = "\winword.exe"
-            apertura = True
+            apertura_office = True
         ElseIf estensione(estensione.Count - 1) = "xls" Or estensione(estensione.Count - 1) = "xlsx" Then
             assistant = "\excel.exe"
-            apertura = True
+            apertura_office = True
         ElseIf estensione(estensione.Count - 1) = "pps" Or estensione(estensione.Count - 1) = "ppsx" Or estensione(estensione.Count - 1) = "ppt" Or estensione(estensione.Count - 1) = "pptx" Then
             assistant = "\powerpnt.exe"
-            apertura = True
+            apertura_office = True
         Else
-            apertura = False
+            apertura_office = False
         End If
 
-        If apertura = True Then
+        If apertura_office = True Then
 
             If Directory.Exists(My.Computer.FileSystem.SpecialDirectories.Programs & "\Microsoft Office\Office16") Then
                 programma_esterno = My.Computer.FileSystem.SpecialDirectories.Programs & "\Microsoft Office\Office16"
@@ -555,7 +553,7 @@ Public Class Form1
             End If
 
         ElseIf estensione(estensione.Count - 1) = "png" Or estensione(estensione.Count - 1) = "jpg" Or estensione(estensione.Count - 1) = "jpeg" Or estensione(estensione.Count - 1) = "bmp" Or estensione(estensione.Count - 1) = "gif" Or estensione(estensione.Count - 1) = "ico" Then
-            apertura1 = True
+            apertura_immagine = True
             Form2.Show()
             Form2.PictureBox1.Image = Image.FromFile(directory_lista1 & "\" & ListView2.Items(ListView2.FocusedItem.Index).Text)
             Form2.PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
@@ -573,7 +571,7 @@ Public Class Form1
                 MsgBox("Errore nell'apertura del File", MsgBoxStyle.Critical, "Legal Platform")
             End If
         Else
-            If apertura1 = False Then
+            If apertura_immagine = False Then
                 MsgBox("Estensione del file non riconosciuto", MsgBoxStyle.Critical, "Legal Platform")
             End If
         End If
